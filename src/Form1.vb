@@ -36,6 +36,13 @@ Partial Public Class Form1
     'Shared (static) variables
     Private Shared nSeconds As Long
     Private Shared iBegin As Long
+    Private Shared iEnd As Long
+    Private Shared iTime As Long
+    Private Shared nMinutes As Long
+    Private Shared minValue As Long
+    Private Shared maxValue As Long
+    Private Shared randValue1 As Double
+    Private Shared randValue2 As Double
     Private Shared opIndex As Short
     Private Shared numProblems As Short
     Private Shared iError As Short
