@@ -97,8 +97,9 @@ Partial Public Class Form1
 
 
     Private Sub btnPrintOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintOptions.Click
-        ' frmPrint_Options must already be assigned here. ShowDialog blocks this form until the
-        ' options form is dismissed.
+        ' A new options form opens on the current settings each time. ShowDialog blocks this form
+        ' until the options form is dismissed.
+        frmPrint_Options = New Print_Options
         frmPrint_Options.ShowDialog()
     End Sub
 

@@ -43,6 +43,14 @@ Public Class Print_Options
         txtMarginTop.Text = Form1.marginTop
         txtMarginBottom.Text = Form1.marginBottom
 
+        ' keep the settings the form opened with, for Cancel Changes
+        currentPrintDevice = Form1.printDevice
+        currentPrintOrientation = Form1.printOrientation
+        currentMarginLeft = Form1.marginLeft
+        currentMarginRight = Form1.marginRight
+        currentMarginTop = Form1.marginTop
+        currentMarginBottom = Form1.marginBottom
+
         ' Focus starts on Close rather than on a margin box.
         btnCloseForm.Select()
 

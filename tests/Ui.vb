@@ -30,6 +30,10 @@ Friend Class Ui
                     If ui.failure Is Nothing Then ui.failure = ex
                 Finally
                     ui.timer.Stop()
+                    ' The windows that were answered are disposed while Form1 still stands.
+                    For Each window As Form In Enumerable.Reverse(ui.handled)
+                        window.Dispose()
+                    Next
                     form.Hide()
                     form.Dispose()
                 End Try
@@ -70,14 +74,21 @@ Friend Class Ui
             handled.Add(window)
             Dim message As FieldInfo = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Seen.Add(window.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(window))))
-            Try
-                If answers.Count = 0 Then Throw New Exception("Nothing was set to answer """ & Seen.Last() & """.")
-                answers.Dequeue()(window)
-            Catch ex As Exception
-                If failure Is Nothing Then failure = ex
-                window.Close()
-            End Try
+            Dim answer As Action(Of Form) = If(answers.Count = 0, Nothing, answers.Dequeue())
+            ' The answer runs from the window's message loop after this tick, so that the timer can
+            ' tick again for a window that the answer opens.
+            window.BeginInvoke(New Action(Sub() Reply(window, answer)))
         Next
+    End Sub
+
+    Private Sub Reply(window As Form, answer As Action(Of Form))
+        Try
+            If answer Is Nothing Then Throw New Exception("Nothing was set to answer """ & Seen.Last() & """.")
+            answer(window)
+        Catch ex As Exception
+            If failure Is Nothing Then failure = ex
+            window.Close()
+        End Try
     End Sub
 
     ''' <summary>The label or text box of the problem panel that carries this tag.</summary>
