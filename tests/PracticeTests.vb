@@ -46,6 +46,28 @@ Public Class PracticeTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub BeginShowsEachProblemsNumbersAndSignOnTheScreen()
+        Ui.Run(
+            Sub(form, ui)
+                Begin(form, 0, "2", "9")
+                Application.DoEvents()
+                For Each label As Control In form.pnlProblems.Controls.OfType(Of Label)().Where(Function(c) CInt(c.Tag) >= 10)
+                    Dim shot As New Bitmap(label.Width, label.Height)
+                    Using g As Graphics = Graphics.FromImage(shot)
+                        g.CopyFromScreen(label.PointToScreen(Point.Empty), Point.Empty, label.Size)
+                    End Using
+                    Dim inked As Boolean = False
+                    For x As Integer = 0 To shot.Width - 1
+                        For y As Integer = 0 To shot.Height - 1
+                            inked = inked Or shot.GetPixel(x, y).GetBrightness() < 0.5
+                        Next
+                    Next
+                    Assert.True(inked, "Nothing shows in the label tagged " & CStr(label.Tag) & " for """ & label.Text & """.")
+                Next
+            End Sub)
+    End Sub
+
     <Theory>
     <InlineData(0, 3, "")>
     <InlineData(2, 2, "Multiplication: For multiplication exercises, provide the exact answer.")>
