@@ -46,8 +46,10 @@ Public Class PrintOptionsTests
                       "Print Options: "}, ui.Seen)
     End Sub
 
-    <Fact>
-    Public Sub CancelChangesPutsBackTheSettingsTheDialogOpenedWith()
+    <Theory>
+    <InlineData("btnCancelChanges", "1, 1, 0.4, 0.2, 0.3, 0.2", "Print Options: Changes Cancelled.")>
+    <InlineData("btnResetDefault", "1, 1, 0.2, 0.2, 0.3, 0.2", "Print Options: Print Options Reset to Default Values.")>
+    Public Sub CancelOrResetPutsBackTheSettingsTheDialogOpenedWithOrTheDefaults(button As String, settingsAfter As String, message As String)
         Dim shown As New List(Of String)
         Dim ui As Ui = Ui.Run(
             Sub(form, test)
@@ -55,34 +57,15 @@ Public Class PrintOptionsTests
                 test.Answer(Dialog(shown, Sub(options)
                                               Change(options)
                                               options.btnAcceptChanges.PerformClick()
-                                              options.btnCancelChanges.PerformClick()
+                                              DirectCast(options.Controls(button), Button).PerformClick()
                                               shown.Add(Settings())
                                               options.Close()
                                           End Sub),
                             Ui.Press("OK"), Ui.Press("OK"))
                 form.btnPrintOptions.PerformClick()
             End Sub)
-        Assert.Equal({"Print Preview (default), Landscape (default), 0.4, 0.2, 0.3, 0.2", "1, 1, 0.4, 0.2, 0.3, 0.2"}, shown)
-        Assert.Equal("Print Options: Changes Cancelled.", ui.Seen(2))
-    End Sub
-
-    <Fact>
-    Public Sub ResetToDefaultValuesSetsPrintPreviewLandscapeAndTheDefaultMargins()
-        Dim shown As New List(Of String)
-        Dim ui As Ui = Ui.Run(
-            Sub(form, test)
-                test.Answer(Dialog(shown, Sub(options)
-                                              Change(options)
-                                              options.btnAcceptChanges.PerformClick()
-                                              options.btnResetDefault.PerformClick()
-                                              shown.Add(Settings())
-                                              options.Close()
-                                          End Sub),
-                            Ui.Press("OK"), Ui.Press("OK"))
-                form.btnPrintOptions.PerformClick()
-            End Sub)
-        Assert.Equal("1, 1, 0.2, 0.2, 0.3, 0.2", shown(1))
-        Assert.Equal("Print Options: Print Options Reset to Default Values.", ui.Seen(2))
+        Assert.Equal({"Print Preview (default), Landscape (default), 0.4, 0.2, 0.3, 0.2", settingsAfter}, shown)
+        Assert.Equal(message, ui.Seen(2))
     End Sub
 
     <Fact>
