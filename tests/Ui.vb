@@ -72,6 +72,7 @@ Friend Class Ui
         For Each window As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If Not window.Modal OrElse Not window.Visible OrElse handled.Contains(window) Then Continue For
             handled.Add(window)
+            ' Mono's message box keeps its text in this field; other windows show only their caption.
             Dim message As FieldInfo = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Seen.Add(window.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(window))))
             Dim answer As Action(Of Form) = If(answers.Count = 0, Nothing, answers.Dequeue())
