@@ -57,13 +57,7 @@ Public Class PracticeTests
                     Using g As Graphics = Graphics.FromImage(shot)
                         g.CopyFromScreen(label.PointToScreen(Point.Empty), Point.Empty, label.Size)
                     End Using
-                    Dim inked As Boolean = False
-                    For x As Integer = 0 To shot.Width - 1
-                        For y As Integer = 0 To shot.Height - 1
-                            inked = inked Or shot.GetPixel(x, y).GetBrightness() < 0.5
-                        Next
-                    Next
-                    Assert.True(inked, "Nothing shows in the label tagged " & CStr(label.Tag) & " for """ & label.Text & """.")
+                    Assert.True(Ui.Holds(shot, Function(pixel) pixel.GetBrightness() < 0.5), "Nothing shows in the label tagged " & CStr(label.Tag) & " for """ & label.Text & """.")
                 Next
             End Sub)
     End Sub

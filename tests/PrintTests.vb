@@ -8,15 +8,6 @@ Public Class PrintTests
                End Sub
     End Function
 
-    Private Shared Function Holds(page As Bitmap, wanted As Color) As Boolean
-        For x As Integer = 0 To page.Width - 1 Step 2
-            For y As Integer = 0 To page.Height - 1 Step 2
-                If page.GetPixel(x, y).ToArgb() = wanted.ToArgb() Then Return True
-            Next
-        Next
-        Return False
-    End Function
-
     Private Shared Sub AnswerASet(form As Form1)
         form.txtMin.Text = "2"
         form.txtMax.Text = "9"
@@ -38,8 +29,8 @@ Public Class PrintTests
         Assert.Equal("Print preview: ", Assert.Single(ui.Seen))
         Dim page As Bitmap = Assert.Single(pages)
         Assert.True(page.Width > page.Height)
-        Assert.True(Holds(page, Color.LightGreen))
-        Assert.True(Holds(page, Color.Pink))
+        Assert.True(Ui.Holds(page, Function(pixel) pixel.ToArgb() = Color.LightGreen.ToArgb()))
+        Assert.True(Ui.Holds(page, Function(pixel) pixel.ToArgb() = Color.Pink.ToArgb()))
     End Sub
 
     <Fact>
@@ -60,7 +51,7 @@ Public Class PrintTests
             End Sub)
         Dim page As Bitmap = Assert.Single(pages)
         Assert.True(page.Height > page.Width)
-        Assert.True(Holds(page, Color.LightGreen))
+        Assert.True(Ui.Holds(page, Function(pixel) pixel.ToArgb() = Color.LightGreen.ToArgb()))
     End Sub
 
     <Theory>

@@ -92,6 +92,16 @@ Friend Class Ui
         End Try
     End Sub
 
+    ''' <summary>Whether any pixel of the image passes the test.</summary>
+    Public Shared Function Holds(image As Bitmap, test As Func(Of Color, Boolean)) As Boolean
+        For x As Integer = 0 To image.Width - 1
+            For y As Integer = 0 To image.Height - 1
+                If test(image.GetPixel(x, y)) Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
     ''' <summary>The label or text box of the problem panel that carries this tag.</summary>
     Public Shared Function Tagged(form As Form1, tag As Integer) As Control
         Return form.pnlProblems.Controls.Cast(Of Control)().First(Function(c) CInt(c.Tag) = tag)
