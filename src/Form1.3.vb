@@ -98,9 +98,10 @@ Partial Public Class Form1
 
     Private Sub btnPrintOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintOptions.Click
         ' A new options form opens on the current settings each time. ShowDialog blocks this form
-        ' until the options form is dismissed.
+        ' until the options form is dismissed, and the closed form is then disposed.
         frmPrint_Options = New Print_Options
         frmPrint_Options.ShowDialog()
+        frmPrint_Options.Dispose()
     End Sub
 
     '---------------------------------- End print_options form code ------------------------------

@@ -69,8 +69,8 @@ Public Class PrintOptionsTests
     End Sub
 
     <Fact>
-    Public Sub CloseAsksAndClosesOnlyOnYes()
-        Dim visibleAfterNo As Boolean
+    Public Sub CloseAsksAndClosesOnlyOnYesAndTheClosedDialogIsDisposed()
+        Dim visibleAfterNo, disposedAfterYes As Boolean
         Ui.Run(
             Sub(form, test)
                 test.Answer(Sub(window)
@@ -81,7 +81,9 @@ Public Class PrintOptionsTests
                             End Sub,
                             Ui.Press("No"), Ui.Press("Yes"))
                 form.btnPrintOptions.PerformClick()
+                disposedAfterYes = form.frmPrint_Options.IsDisposed
             End Sub)
         Assert.True(visibleAfterNo)
+        Assert.True(disposedAfterYes)
     End Sub
 End Class
