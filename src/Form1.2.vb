@@ -65,7 +65,17 @@ Partial Public Class Form1
                 txttest.Text += vbCrLf + vbCrLf + "r1 = " + CStr(intValue1) + "     rV1 = " + CStr(randValue1)
             End If
             If opIndex = 3 Then                  ' only apply to divisions
-                ' A zero divisor is drawn again until a nonzero one comes up.
+                ' A zero divisor is drawn again until a nonzero one comes up. A range of zero alone
+                ' has no other divisor, so it gives no problems.
+                If minValue = 0 And maxValue = 0 Then
+                    '------------------------------------------------------------------------------------------------
+                    '   Non-fatal error message - Input validation
+                    '------------------------------------------------------------------------------------------------
+                    Dim errorResponse As DialogResult
+                    errorResponse = MessageBox.Show("Division needs a range of values with a number other than zero.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    iError = 1
+                    Exit Sub
+                End If
                 Do Until intValue2 <> 0      'so that the divisor is never zero
                     intValue2 = minValue * 10 ^ nDec + r.Next(rangeValue)
                     If iDebug > 0 Then

@@ -100,15 +100,16 @@ Public Class PracticeTests
     End Sub
 
     <Theory>
-    <InlineData("", "5", "Missing parameter: Please select a minimum value for the exercise.")>
-    <InlineData("Enter Value", "5", "Missing parameter: Please select a minimum value for the exercise.")>
-    <InlineData("1", "", "Missing parameter: Please select a maximum value for the exercise.")>
-    <InlineData("1", "five", "Invalid parameter: At least one parameter is missing or not valid.")>
-    Public Sub BeginWithAMissingOrUnreadableRangeGivesNoProblems(min As String, max As String, message As String)
+    <InlineData(0, "", "5", "Missing parameter: Please select a minimum value for the exercise.")>
+    <InlineData(0, "Enter Value", "5", "Missing parameter: Please select a minimum value for the exercise.")>
+    <InlineData(0, "1", "", "Missing parameter: Please select a maximum value for the exercise.")>
+    <InlineData(0, "1", "five", "Invalid parameter: At least one parameter is missing or not valid.")>
+    <InlineData(3, "0", "0", "Invalid parameter: Division needs a range of values with a number other than zero.")>
+    Public Sub BeginWithAMissingOrUnusableRangeGivesNoProblems(operation As Integer, min As String, max As String, message As String)
         Ui.Run(
             Sub(form, ui)
                 ui.Answer(Ui.Press("OK"))
-                Begin(form, 0, min, max)
+                Begin(form, operation, min, max)
                 Assert.StartsWith(message, Assert.Single(ui.Seen))
                 Assert.False(Ui.Tagged(form, 30).Visible)
                 Assert.Equal("", Ui.Tagged(form, 10).Text)

@@ -39,8 +39,9 @@ Friend Class Ui
                 End Try
             End Sub)
         thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The test's form did not finish within a minute.")
         If ui.failure IsNot Nothing Then
             Throw New Exception("The test failed on its form's thread: " & ui.failure.Message, ui.failure)
         End If
