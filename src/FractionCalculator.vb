@@ -51,6 +51,7 @@ Module FractionCalculator
 
         '--Space between whole number/numerator ?
         For i = 0 To inputString.Length - 1
+            If myArray(i) = "/" Then Exit For
             If myArray(i) = " " Then
                 nSpaceBefore = i
             End If
@@ -70,8 +71,8 @@ Module FractionCalculator
 
             myInteger = 0
 
-            ' Only the last space counts, and a space at position 0 is not taken as a whole-number
-            ' part.
+            ' Only the last space before the slash counts, and a space at position 0 is not taken
+            ' as a whole-number part.
             If nSpaceBefore > 0 Then
                 myInteger = inputString.Substring(0, nSpaceBefore)
             End If
@@ -145,6 +146,7 @@ Module FractionCalculator
 
         '--Space between whole number/numerator ?
         For i = 0 To inputString.Length - 1
+            If myArray(i) = "/" Then Exit For
             If myArray(i) = " " Then
                 nSpaceBefore = i
             End If
@@ -481,7 +483,7 @@ Module FractionCalculator
         nSpaceLen = cleansed2.Length - 1
 
         For i = 1 To indSimp
-            If IsDigit(simpleEqn(i).Substring(0, 1)) Then
+            If IsDigit(simpleEqn(i).Substring(0, 1)) Or simpleEqn(i).Substring(0, 1) = "." Then
                 myCoef.Text = simpleEqn(i)
                 Read(coef(i), myCoef)
                 ' At i = 1 simpleEqn(0) is Nothing, which does not equal "-", so a leading number
@@ -530,7 +532,7 @@ Module FractionCalculator
                     ' A letter straight after a number was already counted with that number; a
                     ' bare letter counts as 1, negated by a preceding minus and again when it is
                     ' right of the equals.
-                    If Not IsDigit(simpleEqn(i - 1).Substring(0, 1)) Then
+                    If Not IsDigit(simpleEqn(i - 1).Substring(0, 1)) And Not simpleEqn(i - 1).Substring(0, 1) = "." Then
                         If i < iEquals Then
                             If simpleEqn(i - 1) = "-" Then
                                 A -= 1
@@ -550,7 +552,7 @@ Module FractionCalculator
                 If i = 1 Then
                     B += 1
                 Else
-                    If Not IsDigit(simpleEqn(i - 1).Substring(0, 1)) Then
+                    If Not IsDigit(simpleEqn(i - 1).Substring(0, 1)) And Not simpleEqn(i - 1).Substring(0, 1) = "." Then
                         If i < iEquals Then
                             If simpleEqn(i - 1) = "-" Then
                                 B -= 1
@@ -597,7 +599,8 @@ Module FractionCalculator
         Dim n As Integer
         ' Takes the smallest n up to 1,000,000 that makes n * inputValue an integer within
         ' 0.0000005, so the fraction is already in lowest terms. 0.75 gives 3/4; 0.333 gives
-        ' 333/1000, while 0.3333333 gives 1/3.
+        ' 333/1000, while 0.3333333 gives 1/3. A whole number, or a value with no such n, keeps
+        ' mult 1 and is shown as a decimal to 6 places.
         For n = 1 To 1000000
             If (Math.Abs(n * inputValue - Round(n * inputValue, 0)) < testValue) Then
                 mult = n
@@ -607,14 +610,14 @@ Module FractionCalculator
         Next
 
         If mult = 1 Then
-            fractionString = FormatDecimal(num, 0)
+            fractionString = FormatDecimal(inputValue)
         Else
             fractionString = FormatDecimal(num, 0) & "/" & FormatDecimal(mult, 0)
         End If
 
         '-- Mixed Number String
         If mult = 1 Then
-            mixedNumberString = FormatDecimal(num, 0)
+            mixedNumberString = FormatDecimal(inputValue)
         Else
             ' Get whole number piece:
             Dim wholeNumber As Long
@@ -1432,9 +1435,9 @@ Module FractionCalculator
         Dim myOnlyNumerals As String = ""
         Dim i As Integer
 
-        myText = DateTime.Now.ToLongTimeString()
-        ' The last two characters are skipped; "1:05:09 PM" yields digits 10509 and 1 * 3600 + 5 *
-        ' 60 + 9 = 3789 seconds.
+        ' The clock is read on 24 hours whatever the culture, and the last two characters are
+        ' skipped; "13:05:09 PM" yields digits 130509 and 13 * 3600 + 5 * 60 + 9 = 47109 seconds.
+        myText = DateTime.Now.ToString("HH:mm:ss tt", Globalization.CultureInfo.InvariantCulture)
         For i = 0 To myText.Length - 3
             If Char.IsDigit(myText.Substring(i)) Then
                 myOnlyNumerals &= myText(i)

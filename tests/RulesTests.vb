@@ -14,6 +14,8 @@ Public Class RulesTests
         Assert.Equal(-0.75, Read("-3/4"))
         Assert.Equal(2.75, Read("2 3/4"))
         Assert.Equal(-2.75, Read("-2 3/4"))
+        Assert.Equal(0.75, Read("3/4 "))
+        Assert.Equal(2.75, Read("2 3/4 "))
         Assert.ThrowsAny(Of Exception)(Function() Read("abc"))
         Assert.ThrowsAny(Of Exception)(Function() Read(""))
     End Sub
@@ -50,12 +52,35 @@ Public Class RulesTests
     End Sub
 
     <Fact>
-    Public Sub INowCountsTheSecondsOfTheTwelveHourClock()
+    Public Sub ReadLinearEquationTakesDecimalAndFractionCoefficients()
+        Dim pretty As String = ""
+        Dim a, b, c As Double
+        FractionCalculator.ReadLinearEquation(".5x + 2 = y", pretty, a, b, c)
+        Assert.Equal({0.5, -1.0, -2.0}, {a, b, c})
+        FractionCalculator.ReadLinearEquation("x + 3/4 = y", pretty, a, b, c)
+        Assert.Equal({1.0, -1.0, -0.75}, {a, b, c})
+    End Sub
+
+    <Fact>
+    Public Sub WriteFractionShowsAValueWithNoFractionAsADecimal()
+        Dim fraction As String = "", mixed As String = ""
+        FractionCalculator.WriteFraction(-2.75, fraction, mixed)
+        Assert.Equal({"-11/4", "-2 3/4"}, {fraction, mixed})
+        FractionCalculator.WriteFraction(Math.PI, fraction, mixed)
+        Assert.Equal({"3.141593", "3.141593"}, {fraction, mixed})
+    End Sub
+
+    <Theory>
+    <InlineData("en-US")>
+    <InlineData("en-GB")>
+    Public Sub INowCountsTheSecondsOfTheDayInAnyCulture(culture As String)
+        Dim saved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
         Dim before As DateTime = DateTime.Now
         Dim seconds As Integer = FractionCalculator.iNow()
         Dim after As DateTime = DateTime.Now
-        Dim expected As Func(Of DateTime, Integer) =
-            Function(t) (If(t.Hour Mod 12 = 0, 12, t.Hour Mod 12)) * 3600 + t.Minute * 60 + t.Second
+        Threading.Thread.CurrentThread.CurrentCulture = saved
+        Dim expected As Func(Of DateTime, Integer) = Function(t) t.Hour * 3600 + t.Minute * 60 + t.Second
         Assert.Contains(seconds, {expected(before), expected(after)})
     End Sub
 End Class
