@@ -367,8 +367,9 @@ Partial Public Class Form1
                         Try
                             FractionCalculator.Read(answerEntered(iCount1), ctrl)
                             ' An entry counts as correct when it lies within half of the last
-                            ' decimal place: 0.5 when nDec is 0, 0.05 when nDec is 1.
-                            If Math.Abs(answerEntered(iCount1) - answerCorrect(iCount1)) < 1 / (2 * 10 ^ nDec) Then
+                            ' decimal place of the answer: 0.5 when nDec is 0, 0.05 when nDec is 1,
+                            ' and 0.005 for a product of numbers with one decimal.
+                            If Math.Abs(answerEntered(iCount1) - answerCorrect(iCount1)) < 1 / (2 * 10 ^ If(opIndex = 2, 2 * nDec, nDec)) Then
                                 numCorrect += 1
                                 numCorrect_10 += 1
                                 ctrl.BackColor = rightColor
@@ -422,11 +423,11 @@ Partial Public Class Form1
         iBegin = FractionCalculator.iNow()
         ResetControls()
         Dim i As Int16
-        btnCheckAnswers.Enabled = True
         If numAttempted < numProblems Then
             FillProblems()
         End If
         If iError > 0 Then Exit Sub
+        btnCheckAnswers.Enabled = True
         ' Only the answer boxes 30 to 39 are shown again. The correct-answer boxes 40 to 49 stay
         ' hidden until ReadAnswers finds a wrong answer.
         For i = 0 To 9

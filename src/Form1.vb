@@ -125,7 +125,6 @@ Partial Public Class Form1
             txttest.Text = ""
         End If
         ResetControls()
-        btnCheckAnswers.Enabled = True
         ResetFonts()
         ResetScore()
         'Read Operations button:  Addition=0, Subtraction=1, Multiplication=2, Division=3)
@@ -157,6 +156,7 @@ Partial Public Class Form1
             btnReset.Select()
             Exit Sub
         End If
+        btnCheckAnswers.Enabled = True
         ' Tag 50 marks the operator-sign controls. opIndex selects from opSigns, which is in the
         ' same order as the operations list (0 = addition to 3 = division).
         For Each ctrl As System.Windows.Forms.Control In pnlProblems.Controls

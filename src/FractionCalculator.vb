@@ -1228,6 +1228,7 @@ Module FractionCalculator
                 MessageBox.Show("Print to file option is not currently active.  " _
                         & "Please select another option.", "Non-Numerical Parameter", _
                       MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
         End Select
 
         Select Case Form1.printOrientation
