@@ -23,8 +23,7 @@ Partial Public Class Form1
             '------------------------------------------------------------------------------------------------
             '   Fatal error message - program termination
             '------------------------------------------------------------------------------------------------
-            Dim errorResponse As DialogResult
-            errorResponse = MessageBox.Show("The numbers you are trying to use are too large for the program. The program will now terminate. You may want to reset the program before proceeding. If the problem persists, close the program and reopen it; also, please notify Dana of the problem", "Maximum Numerical Values Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("The numbers you are trying to use are too large for the program. The program will now terminate. You may want to reset the program before proceeding. If the problem persists, close the program and reopen it; also, please notify Dana of the problem", "Maximum Numerical Values Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' iError tells btnContinue_Click to stop before the answer boxes are shown.
             iError = 1
             btnReset.Select()
@@ -52,8 +51,7 @@ Partial Public Class Form1
                 '------------------------------------------------------------------------------------------------
                 '   Fatal error message - program termination
                 '------------------------------------------------------------------------------------------------
-                Dim errorResponse As DialogResult
-                errorResponse = MessageBox.Show("The numbers you are trying to use are too large for the program. The program will now terminate. You may want to reset the program before proceeding. If the problem persists, close the program and reopen it; also, please notify Dana of the problem", "Maximum Numerical Values Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("The numbers you are trying to use are too large for the program. The program will now terminate. You may want to reset the program before proceeding. If the problem persists, close the program and reopen it; also, please notify Dana of the problem", "Maximum Numerical Values Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 iError = 1
                 btnReset.Select()
                 Exit Sub
@@ -71,8 +69,7 @@ Partial Public Class Form1
                     '------------------------------------------------------------------------------------------------
                     '   Non-fatal error message - Input validation
                     '------------------------------------------------------------------------------------------------
-                    Dim errorResponse As DialogResult
-                    errorResponse = MessageBox.Show("Division needs a range of values with a number other than zero.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Division needs a range of values with a number other than zero.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     iError = 1
                     Exit Sub
                 End If
@@ -161,8 +158,7 @@ Partial Public Class Form1
                     '------------------------------------------------------------------------------------------------
                     '   Fatal error message - program termination
                     '------------------------------------------------------------------------------------------------
-                    Dim errorResponse As DialogResult
-                    errorResponse = MessageBox.Show("These operations require the display of " + CStr(ix2) + " characters in an input box. The program cannot display more than 12 characters in any input box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("These operations require the display of " + CStr(ix2) + " characters in an input box. The program cannot display more than 12 characters in any input box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     iError = 1
                     btnReset.Select()
                     Exit Sub
@@ -186,8 +182,7 @@ Partial Public Class Form1
                     '------------------------------------------------------------------------------------------------
                     '   Fatal error message - program termination
                     '------------------------------------------------------------------------------------------------
-                    Dim errorResponse As DialogResult
-                    errorResponse = MessageBox.Show("The results of these operations require the display of " + CStr(ix3) + " characters in an output box . The program cannot display more than 17 characters in any output box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("The results of these operations require the display of " + CStr(ix3) + " characters in an output box . The program cannot display more than 17 characters in any output box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     iError = 1
                     btnReset.Select()
                     Exit Sub
@@ -218,8 +213,7 @@ Partial Public Class Form1
             '------------------------------------------------------------------------------------------------
             '   Non-fatal error message - Input validation
             '------------------------------------------------------------------------------------------------
-            Dim errorResponse As DialogResult
-            errorResponse = MessageBox.Show("Please select a minimum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Please select a minimum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtMin.Select()
             Exit Sub
         ElseIf txtMin.Text.Substring(0, 1) = "E" Then
@@ -227,8 +221,7 @@ Partial Public Class Form1
             '------------------------------------------------------------------------------------------------
             '   Non-fatal error message - Input validation
             '------------------------------------------------------------------------------------------------
-            Dim errorResponse As DialogResult
-            errorResponse = MessageBox.Show("Please select a minimum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Please select a minimum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtMin.Select()
             Exit Sub
         End If
@@ -239,8 +232,7 @@ Partial Public Class Form1
             '------------------------------------------------------------------------------------------------
             '   Non-fatal error message - Input validation
             '------------------------------------------------------------------------------------------------
-            Dim errorResponse As DialogResult
-            errorResponse = MessageBox.Show("At least one parameter is missing or not valid.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("At least one parameter is missing or not valid.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
 
@@ -249,8 +241,7 @@ Partial Public Class Form1
             '------------------------------------------------------------------------------------------------
             '   Non-fatal error message - Input validation
             '------------------------------------------------------------------------------------------------
-            Dim errorResponse As DialogResult
-            errorResponse = MessageBox.Show("Please select a maximum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Please select a maximum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtMax.Select()
             Exit Sub
         ElseIf txtMax.Text.Substring(0, 1) = "E" Then
@@ -258,8 +249,7 @@ Partial Public Class Form1
             '------------------------------------------------------------------------------------------------
             '   Non-fatal error message - Input validation
             '------------------------------------------------------------------------------------------------
-            Dim errorResponse As DialogResult
-            errorResponse = MessageBox.Show("Please select a maximum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Please select a maximum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtMax.Select()
             Exit Sub
         End If
@@ -270,8 +260,7 @@ Partial Public Class Form1
             '------------------------------------------------------------------------------------------------
             '   Non-fatal error message - Input validation
             '------------------------------------------------------------------------------------------------
-            Dim errorResponse As DialogResult
-            errorResponse = MessageBox.Show("At least one parameter is missing or not valid.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("At least one parameter is missing or not valid.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
         ' The values are swapped so that minValue is never above maxValue and the range in

@@ -178,17 +178,17 @@ Partial Public Class Form1
         ' Each rule message is modal and comes before the clock is set, so reading time is not
         ' counted. Addition, subtraction and whole-number exercises start timing with no message.
         If opIndex = 2 And nDec > 0 Then
-            Dim x As DialogResult = MessageBox.Show("For multiplication exercises, provide the exact answer.  Do not round your answer." &
-                                                    "  Timing will begin when you click on the ""Okay"" button",
-                                                    "Multiplication", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show("For multiplication exercises, provide the exact answer.  Do not round your answer." &
+                            "  Timing will begin when you click on the ""Okay"" button",
+                            "Multiplication", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         ElseIf opIndex = 3 And nDec = 1 Then
             ' A separate message for one decimal place keeps the wording singular ("place" rather
             ' than "places").
-            Dim x As DialogResult = MessageBox.Show("For division exercises, provide the answer to at least 1 decimal place.  Timing will begin when you click on the ""Okay"" button",
-                                                     "Division", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show("For division exercises, provide the answer to at least 1 decimal place.  Timing will begin when you click on the ""Okay"" button",
+                            "Division", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         ElseIf opIndex = 3 And nDec > 0 Then
-            Dim x As DialogResult = MessageBox.Show("For division exercises, provide the answer to at least " & nDec & " decimal places.  Timing will begin when you click on the ""Okay"" button",
-                                                     "Division", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show("For division exercises, provide the answer to at least " & nDec & " decimal places.  Timing will begin when you click on the ""Okay"" button",
+                            "Division", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If
         ' This runs only after any message is dismissed. It zeroes the elapsed seconds and stores
         ' the start time that answer timing is measured from.

@@ -61,7 +61,7 @@ Public Class Print_Options
         ' set print options
         SetPrintOptions()
 
-        Dim myResponse As DialogResult = MessageBox.Show("Changes Accepted.", "Print Options", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("Changes Accepted.", "Print Options", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 
@@ -82,7 +82,7 @@ Public Class Print_Options
         ' set print options
         SetPrintOptions()
 
-        Dim myResponse As DialogResult = MessageBox.Show("Changes Cancelled.", "Print Options", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("Changes Cancelled.", "Print Options", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 
@@ -102,7 +102,7 @@ Public Class Print_Options
         ' set print options
         SetPrintOptions()
 
-        Dim myResponse As DialogResult = MessageBox.Show("Print Options Reset to Default Values.", "Print Options", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("Print Options Reset to Default Values.", "Print Options", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 
