@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Private Sub FillProblems()
         Dim intValue1, intValue2 As Double
-        Dim iCount1, i As Int16
+        Dim i As Int16
         Dim r As New Random()
         intValue1 = 0
         intValue2 = 0
@@ -29,11 +29,10 @@ Partial Public Class Form1
             btnReset.Select()
             Exit Sub
         End Try
-        Dim ix1, ix2, ix3, ix4 As Int16
-        ix3 = 0
-        ix2 = 0
-        ix1 = 0
-        For iCount1 = 0 To 9
+        Dim maxCharsInputs, maxCharsAnswers, answerChars As Int16
+        maxCharsAnswers = 0
+        maxCharsInputs = 0
+        For i = 0 To 9
             Try
                 ' Each operand is drawn as a whole count of decimal steps from the scaled minimum.
                 ' r.Next returns 0 to rangeValue - 1, so the result runs from min to max
@@ -86,79 +85,78 @@ Partial Public Class Form1
             End If
             Select Case opIndex
                 Case 0
-                    topNum(ix1) = FractionCalculator.FormatFixedDecimal(randValue1, nDec)
-                    botNum(ix1) = FractionCalculator.FormatFixedDecimal(randValue2, nDec)
-                    answerCorrect(ix1) = randValue1 + randValue2
+                    topNum(i) = FractionCalculator.FormatFixedDecimal(randValue1, nDec)
+                    botNum(i) = FractionCalculator.FormatFixedDecimal(randValue2, nDec)
+                    answerCorrect(i) = randValue1 + randValue2
                     ' Placeholder value that ReadAnswers replaces when it reads an entry for this
                     ' problem.
-                    answerEntered(ix1) = 100000000.0
+                    answerEntered(i) = 100000000.0
                 Case 1
-                    topNum(ix1) = FractionCalculator.FormatFixedDecimal(randValue1, nDec)
-                    botNum(ix1) = FractionCalculator.FormatFixedDecimal(randValue2, nDec)
-                    answerCorrect(ix1) = randValue1 - randValue2
-                    answerEntered(ix1) = 100000000.0
+                    topNum(i) = FractionCalculator.FormatFixedDecimal(randValue1, nDec)
+                    botNum(i) = FractionCalculator.FormatFixedDecimal(randValue2, nDec)
+                    answerCorrect(i) = randValue1 - randValue2
+                    answerEntered(i) = 100000000.0
                 Case 2
-                    topNum(ix1) = FractionCalculator.FormatFixedDecimal(randValue1, nDec)
-                    botNum(ix1) = FractionCalculator.FormatFixedDecimal(randValue2, nDec)
-                    answerCorrect(ix1) = randValue1 * randValue2
-                    answerEntered(ix1) = 100000000.0
+                    topNum(i) = FractionCalculator.FormatFixedDecimal(randValue1, nDec)
+                    botNum(i) = FractionCalculator.FormatFixedDecimal(randValue2, nDec)
+                    answerCorrect(i) = randValue1 * randValue2
+                    answerEntered(i) = 100000000.0
                     If iDebug > 0 Then
-                        txttest.Text += vbCrLf + CStr(topNum(ix1)) + " x " + CStr(botNum(ix1)) + " = " + CStr(answerCorrect(ix1))
+                        txttest.Text += vbCrLf + CStr(topNum(i)) + " x " + CStr(botNum(i)) + " = " + CStr(answerCorrect(i))
                     End If
                 Case 3
                     ' The dividend is built as the product of the two operands, so every division
                     ' comes out even and its quotient is the first operand, as in 3.5 * 2 = 7.0
                     ' and 7.0 / 2 = 3.5.
-                    topNum(ix1) = FractionCalculator.FormatFixedDecimal(randValue1 * randValue2, nDec)
-                    botNum(ix1) = FractionCalculator.FormatFixedDecimal(randValue2, nDec)
+                    topNum(i) = FractionCalculator.FormatFixedDecimal(randValue1 * randValue2, nDec)
+                    botNum(i) = FractionCalculator.FormatFixedDecimal(randValue2, nDec)
                     ' The answer is worked out from the stored operands after formatting, so it
                     ' agrees with the numbers the student actually sees.
-                    answerCorrect(ix1) = topNum(ix1) / botNum(ix1)
-                    answerEntered(ix1) = 100000000.0
+                    answerCorrect(i) = topNum(i) / botNum(i)
+                    answerEntered(i) = 100000000.0
                     If iDebug > 0 Then
-                        txttest.Text += vbCrLf + CStr(topNum(ix1)) + " / " + CStr(botNum(ix1)) + " = " + CStr(topNum(ix1) / botNum(ix1))
+                        txttest.Text += vbCrLf + CStr(topNum(i)) + " / " + CStr(botNum(i)) + " = " + CStr(topNum(i) / botNum(i))
                     End If
             End Select
 
 
             ' Operand widths are measured with 2 * nDec decimals, so the font fits the widest
             ' dividend; in division the dividend is a product.
-            ix2 = Math.Max(ix2, FractionCalculator.FormatDecimal(topNum(ix1), 2 * nDec).Length)
-            ix2 = Math.Max(ix2, FractionCalculator.FormatDecimal(botNum(ix1), 2 * nDec).Length)
+            maxCharsInputs = Math.Max(maxCharsInputs, FractionCalculator.FormatDecimal(topNum(i), 2 * nDec).Length)
+            maxCharsInputs = Math.Max(maxCharsInputs, FractionCalculator.FormatDecimal(botNum(i), 2 * nDec).Length)
             If opIndex < 2 Then
-                ix4 = FractionCalculator.FormatDecimal(answerCorrect(ix1), nDec).Length
+                answerChars = FractionCalculator.FormatDecimal(answerCorrect(i), nDec).Length
             ElseIf opIndex = 2 Then
                 ' A product of two numbers with nDec decimals can carry up to 2 * nDec decimals,
                 ' as in 1.5 * 2.5 = 3.75, so multiplication answers are measured and shown with
                 ' that many.
-                ix4 = FractionCalculator.FormatDecimal(answerCorrect(ix1), 2 * nDec).Length
+                answerChars = FractionCalculator.FormatDecimal(answerCorrect(i), 2 * nDec).Length
             Else ' division
-                ix4 = FractionCalculator.FormatDecimal(answerCorrect(ix1), nDec).Length
+                answerChars = FractionCalculator.FormatDecimal(answerCorrect(i), nDec).Length
             End If
-            ix3 = Math.Max(ix3, ix4)
-            ix1 = ix1 + 1
+            maxCharsAnswers = Math.Max(maxCharsAnswers, answerChars)
         Next
         If iDebug > 0 Then
-            txttest.Text += vbCrLf + vbCrLf + "maxCharsInputs = " + CStr(ix2) + vbCrLf + "maxCharsAnswers = " + CStr(ix3)
+            txttest.Text += vbCrLf + vbCrLf + "maxCharsInputs = " + CStr(maxCharsInputs) + vbCrLf + "maxCharsAnswers = " + CStr(maxCharsAnswers)
         End If
         ' Tags 10 to 19 hold the top operands and tags 20 to 29 the bottom ones. One font is
         ' chosen from the widest operand so all problems match; more than 12 characters cannot be
         ' shown.
         For Each ctrl As Control In pnlProblems.Controls
             If TypeOf ctrl Is Label And ctrl.Tag >= 10 And ctrl.Tag <= 29 Then
-                If ix2 <= 6 Then
+                If maxCharsInputs <= 6 Then
                     ctrl.Font = Output_Font14
-                ElseIf ix2 <= 7 Then
+                ElseIf maxCharsInputs <= 7 Then
                     ctrl.Font = Output_Font12
-                ElseIf ix2 <= 9 Then
+                ElseIf maxCharsInputs <= 9 Then
                     ctrl.Font = Output_Font10
-                ElseIf ix2 <= 12 Then
+                ElseIf maxCharsInputs <= 12 Then
                     ctrl.Font = Output_Font8
                 Else
                     '------------------------------------------------------------------------------------------------
                     '   Fatal error message - program termination
                     '------------------------------------------------------------------------------------------------
-                    MessageBox.Show("These operations require the display of " + CStr(ix2) + " characters in an input box. The program cannot display more than 12 characters in any input box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("These operations require the display of " + CStr(maxCharsInputs) + " characters in an input box. The program cannot display more than 12 characters in any input box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     iError = 1
                     btnReset.Select()
                     Exit Sub
@@ -170,39 +168,37 @@ Partial Public Class Form1
         ' be shown.
         For Each ctrl As Control In pnlProblems.Controls
             If TypeOf ctrl Is TextBox And ctrl.Tag >= 30 And ctrl.Tag <= 49 Then
-                If ix3 <= 9 Then
+                If maxCharsAnswers <= 9 Then
                     ctrl.Font = Output_Font14
-                ElseIf ix3 <= 11 Then
+                ElseIf maxCharsAnswers <= 11 Then
                     ctrl.Font = Output_Font12
-                ElseIf ix3 <= 14 Then
+                ElseIf maxCharsAnswers <= 14 Then
                     ctrl.Font = Output_Font10
-                ElseIf ix3 <= 17 Then
+                ElseIf maxCharsAnswers <= 17 Then
                     ctrl.Font = Output_Font8
                 Else
                     '------------------------------------------------------------------------------------------------
                     '   Fatal error message - program termination
                     '------------------------------------------------------------------------------------------------
-                    MessageBox.Show("The results of these operations require the display of " + CStr(ix3) + " characters in an output box . The program cannot display more than 17 characters in any output box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("The results of these operations require the display of " + CStr(maxCharsAnswers) + " characters in an output box . The program cannot display more than 17 characters in any output box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     iError = 1
                     btnReset.Select()
                     Exit Sub
                 End If
             End If
         Next
-        iCount1 = 0
-        ' iCount1 advances with i, so problem i goes to the labels tagged 10 + i and 20 + i.
+        ' Problem i goes to the labels tagged 10 + i and 20 + i.
         For i = 0 To 9
             For Each ctrl As Control In pnlProblems.Controls
-                If (TypeOf ctrl Is Label Or TypeOf ctrl Is TextBox) And ctrl.Tag = 10 + iCount1 Then
+                If (TypeOf ctrl Is Label Or TypeOf ctrl Is TextBox) And ctrl.Tag = 10 + i Then
                     ctrl.Text = FractionCalculator.FormatFixedDecimal(topNum(i), nDec)
                 End If
             Next
             For Each ctrl As Control In pnlProblems.Controls
-                If (TypeOf ctrl Is Label Or TypeOf ctrl Is TextBox) And ctrl.Tag = 20 + iCount1 Then
+                If (TypeOf ctrl Is Label Or TypeOf ctrl Is TextBox) And ctrl.Tag = 20 + i Then
                     ctrl.Text = FractionCalculator.FormatFixedDecimal(botNum(i), nDec)
                 End If
             Next
-            iCount1 += 1
         Next
     End Sub
 
@@ -328,37 +324,34 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ReadAnswers()
-        Dim iCount1 As Int16
-        iCount1 = 0
-
         For i = 0 To 9
             For Each ctrl As Control In pnlProblems.Controls
-                If (TypeOf ctrl Is Label Or TypeOf ctrl Is TextBox) And ctrl.Tag = 30 + iCount1 Then
+                If (TypeOf ctrl Is Label Or TypeOf ctrl Is TextBox) And ctrl.Tag = 30 + i Then
                     ' A blank answer counts as wrong, and the correct result is shown in the box
                     ' tagged 40 + i.
                     If ctrl.Text.Length = 0 Then
                         numIncorrect += 1
                         numIncorrect_10 += 1
                         For Each ctrlX As Control In pnlProblems.Controls
-                            If TypeOf ctrlX Is TextBox And ctrlX.Tag = 40 + iCount1 Then
+                            If TypeOf ctrlX Is TextBox And ctrlX.Tag = 40 + i Then
                                 ctrlX.Show()
                                 ctrl.BackColor = wrongColor
                                 If opIndex < 2 Then
-                                    ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), nDec)
+                                    ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), nDec)
                                 ElseIf opIndex = 2 Then
-                                    ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), 2 * nDec)
+                                    ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), 2 * nDec)
                                 Else
-                                    ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), nDec)
+                                    ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), nDec)
                                 End If
                             End If
                         Next
                     Else
                         Try
-                            FractionCalculator.Read(answerEntered(iCount1), ctrl)
+                            FractionCalculator.Read(answerEntered(i), ctrl)
                             ' An entry counts as correct when it lies within half of the last
                             ' decimal place of the answer: 0.5 when nDec is 0, 0.05 when nDec is 1,
                             ' and 0.005 for a product of numbers with one decimal.
-                            If Math.Abs(answerEntered(iCount1) - answerCorrect(iCount1)) < 1 / (2 * 10 ^ If(opIndex = 2, 2 * nDec, nDec)) Then
+                            If Math.Abs(answerEntered(i) - answerCorrect(i)) < 1 / (2 * 10 ^ If(opIndex = 2, 2 * nDec, nDec)) Then
                                 numCorrect += 1
                                 numCorrect_10 += 1
                                 ctrl.BackColor = rightColor
@@ -366,15 +359,15 @@ Partial Public Class Form1
                                 numIncorrect += 1
                                 numIncorrect_10 += 1
                                 For Each ctrlX As Control In pnlProblems.Controls
-                                    If TypeOf ctrlX Is TextBox And ctrlX.Tag = 40 + iCount1 Then
+                                    If TypeOf ctrlX Is TextBox And ctrlX.Tag = 40 + i Then
                                         ctrlX.Show()
                                         ctrl.BackColor = wrongColor
                                         If opIndex < 2 Then
-                                            ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), nDec)
+                                            ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), nDec)
                                         ElseIf opIndex = 2 Then
-                                            ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), 2 * nDec)
+                                            ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), 2 * nDec)
                                         Else
-                                            ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), nDec)
+                                            ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), nDec)
                                         End If
                                     End If
                                 Next
@@ -385,15 +378,15 @@ Partial Public Class Form1
                             numIncorrect += 1
                             numIncorrect_10 += 1
                             For Each ctrlX As Control In pnlProblems.Controls
-                                If TypeOf ctrlX Is TextBox And ctrlX.Tag = 40 + iCount1 Then
+                                If TypeOf ctrlX Is TextBox And ctrlX.Tag = 40 + i Then
                                     ctrlX.Show()
                                     ctrl.BackColor = wrongColor
                                     If opIndex < 2 Then
-                                        ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), nDec)
+                                        ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), nDec)
                                     ElseIf opIndex = 2 Then
-                                        ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), 2 * nDec)
+                                        ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), 2 * nDec)
                                     Else
-                                        ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(iCount1), nDec)
+                                        ctrlX.Text = FractionCalculator.FormatDecimal(answerCorrect(i), nDec)
                                     End If
                                 End If
                             Next
@@ -402,7 +395,6 @@ Partial Public Class Form1
                     End If
                 End If
             Next
-            iCount1 = iCount1 + 1
         Next
     End Sub
 
