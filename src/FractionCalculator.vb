@@ -15,14 +15,13 @@ Module FractionCalculator
 
         Dim nLen As Short
         Dim nSpaceBefore As Short
-        Dim nSpace As Short
+        Dim nSlashPosition As Short
         Dim nSlash As Short
         Dim nNeg As Short
         Dim i As Short
         ' Text longer than 101 characters does not fit myArray.
         Dim myArray(100) As String
         Dim inputString As String = inputBox.Text
-        Dim denString As String
 
         Dim myInteger As Long
         Dim myNumerator As Long
@@ -36,7 +35,7 @@ Module FractionCalculator
         Next
 
         nSpaceBefore = -1
-        nSpace = 0
+        nSlashPosition = 0
         nNeg = 0
         nSlash = 0
 
@@ -60,7 +59,7 @@ Module FractionCalculator
         '--Is there a slash?
         For i = 0 To inputString.Length - 1
             If myArray(i) = "/" Then
-                nSpace = i
+                nSlashPosition = i
                 nSlash = 1
                 Exit For
             End If
@@ -77,21 +76,20 @@ Module FractionCalculator
                 myInteger = inputString.Substring(0, nSpaceBefore)
             End If
 
-            denString = CLng(inputString.Substring((nSpaceBefore + 1), (nSpace - nSpaceBefore) - 1))
-            ' myDenominator takes the digits between the last space and the slash, myNumerator
+            ' myNumerator takes the digits between the last space and the slash, myDenominator
             ' those after the slash, so "2 3/4" gives 2 + 3 / 4 = 2.75.
-            myDenominator = inputString.Substring((nSpaceBefore + 1), (nSpace - nSpaceBefore) - 1)
+            myNumerator = inputString.Substring((nSpaceBefore + 1), (nSlashPosition - nSpaceBefore) - 1)
 
-            ' Get numerator
-            myNumerator = CLng(inputString.Substring((nSpace + 1), (inputString.Length - nSpace - 1)))
+            ' Get denominator
+            myDenominator = CLng(inputString.Substring((nSlashPosition + 1), (inputString.Length - nSlashPosition - 1)))
 
             If nNeg = 0 Then
-                inputValue = CDbl(myInteger + (myDenominator / myNumerator))
+                inputValue = CDbl(myInteger + (myNumerator / myDenominator))
             Else
                 ' The minus is still in inputString, so myInteger or the fraction part may already
                 ' be negative; Abs plus subtraction applies it once. "-2 3/4" gives -2 - 0.75 and
                 ' "-3/4" gives 0 - Abs(-3 / 4).
-                inputValue = CDbl(myInteger - (Math.Abs(myDenominator / myNumerator)))
+                inputValue = CDbl(myInteger - (Math.Abs(myNumerator / myDenominator)))
             End If
         Else
             ' Without a slash the whole text goes to CDbl, which throws on empty or non-numeric
@@ -112,12 +110,11 @@ Module FractionCalculator
 
         Dim nLen As Short
         Dim nSpaceBefore As Short
-        Dim nSpace As Short
+        Dim nSlashPosition As Short
         Dim nSlash As Short
         Dim nNeg As Short
         Dim i As Short
         Dim myArray(100) As String
-        Dim denString As String
 
         Dim myInteger As Long
         Dim myNumerator As Long
@@ -131,7 +128,7 @@ Module FractionCalculator
         Next
 
         nSpaceBefore = -1
-        nSpace = 0
+        nSlashPosition = 0
         nNeg = 0
         nSlash = 0
 
@@ -155,7 +152,7 @@ Module FractionCalculator
         '--Is there a slash?
         For i = 0 To inputString.Length - 1
             If myArray(i) = "/" Then
-                nSpace = i
+                nSlashPosition = i
                 nSlash = 1
                 Exit For
             End If
@@ -170,16 +167,15 @@ Module FractionCalculator
                 myInteger = inputString.Substring(0, nSpaceBefore)
             End If
 
-            denString = CLng(inputString.Substring((nSpaceBefore + 1), (nSpace - nSpaceBefore) - 1))
-            myDenominator = inputString.Substring((nSpaceBefore + 1), (nSpace - nSpaceBefore) - 1)
+            myNumerator = inputString.Substring((nSpaceBefore + 1), (nSlashPosition - nSpaceBefore) - 1)
 
-            ' Get numerator
-            myNumerator = CLng(inputString.Substring((nSpace + 1), (inputString.Length - nSpace - 1)))
+            ' Get denominator
+            myDenominator = CLng(inputString.Substring((nSlashPosition + 1), (inputString.Length - nSlashPosition - 1)))
 
             If nNeg = 0 Then
-                inputValue = CDbl(myInteger + (myDenominator / myNumerator))
+                inputValue = CDbl(myInteger + (myNumerator / myDenominator))
             Else
-                inputValue = CDbl(myInteger - (Math.Abs(myDenominator / myNumerator)))
+                inputValue = CDbl(myInteger - (Math.Abs(myNumerator / myDenominator)))
             End If
         Else
             inputValue = CDbl(inputString)
