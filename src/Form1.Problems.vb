@@ -315,7 +315,7 @@ Partial Public Class Form1
         End If
         If numAttempted < numProblems Then
             txtResults.Show()
-            txtResults.Text = "You have " + CStr(CShort(numProblems - numAttempted)) + " problems left."
+            txtResults.Text = "You have " + CStr(numProblems - numAttempted) + " problems left."
             btnContinue.Show()
         Else
             txtResults.Show()
@@ -435,7 +435,7 @@ Partial Public Class Form1
 
     Private Sub Reset()
         cboOperation.SelectedIndex = 0
-        opIndex = CShort(cboOperation.SelectedIndex)
+        opIndex = cboOperation.SelectedIndex
         cboProblems.SelectedIndex = 1
         numProblems = 20
         radIntegers.Checked = True

@@ -55,11 +55,11 @@ Partial Public Class Form1
     Public Shared marginBottom As Single
     Private Shared iDebug As Short = 0
     Private Shared nDec As Short = 0
-    Public Shared multSign As Char = CChar(Char.ConvertFromUtf32(Integer.Parse("2219", Globalization.NumberStyles.HexNumber)))
-    Public Shared divideSign As Char = CChar(Char.ConvertFromUtf32(Integer.Parse("00F7", Globalization.NumberStyles.HexNumber)))
-    Public Shared sqRootSign As Char = CChar(Char.ConvertFromUtf32(Integer.Parse("221A", Globalization.NumberStyles.HexNumber)))
-    Public Shared cubeRootSign As Char = CChar(Char.ConvertFromUtf32(Integer.Parse("221B", Globalization.NumberStyles.HexNumber)))
-    Public Shared fourthRootSign As Char = CChar(Char.ConvertFromUtf32(Integer.Parse("221C", Globalization.NumberStyles.HexNumber)))
+    Public Shared multSign As Char = ChrW(&H2219)
+    Public Shared divideSign As Char = ChrW(&HF7)
+    Public Shared sqRootSign As Char = ChrW(&H221A)
+    Public Shared cubeRootSign As Char = ChrW(&H221B)
+    Public Shared fourthRootSign As Char = ChrW(&H221C)
     Private Shared topNum(9) As Double
     Private Shared botNum(9) As Double
     Private Shared answerCorrect(9) As Double

@@ -1436,7 +1436,7 @@ Module FractionCalculator
         ' skipped; "13:05:09 PM" yields digits 130509 and 13 * 3600 + 5 * 60 + 9 = 47109 seconds.
         myText = DateTime.Now.ToString("HH:mm:ss tt", Globalization.CultureInfo.InvariantCulture)
         For i = 0 To myText.Length - 3
-            If Char.IsDigit(myText.Substring(i)) Then
+            If Char.IsDigit(myText(i)) Then
                 myOnlyNumerals &= myText(i)
             End If
         Next
