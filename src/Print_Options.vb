@@ -56,7 +56,7 @@ Public Class Print_Options
 
     End Sub
 
-    Private Sub btnAcceptedChanges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAcceptChanges.Click
+    Private Sub btnAcceptChanges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAcceptChanges.Click
 
         ' set print options
         SetPrintOptions()
@@ -96,7 +96,7 @@ Public Class Print_Options
         cboOrientation.SelectedIndex = 1
         txtMarginLeft.Text = 0.2!
         txtMarginRight.Text = 0.2!
-        txtMarginTop.Text = 0.3!
+        txtMarginTop.Text = Form1.DEFAULT_MARGIN_TOP
         txtMarginBottom.Text = 0.2!
 
         ' set print options
