@@ -266,9 +266,7 @@ Module FractionCalculator
         inputEqn = Trim(inputEqn)
         Dim char1 As String
         Dim cleansed As String = ""
-        Dim cleansed1 As String
         For i = 0 To inputEqn.Length - 1
-            char1 = inputEqn.Substring(i, 1)
             If inputEqn.Substring(i, 1) = "=" Then
                 nEquals += 1
             End If
@@ -319,9 +317,8 @@ Module FractionCalculator
             ' Keeps text through position theSpace and trims the rest, so one pass drops every
             ' space right after that point. Repeating until none is found leaves only single
             ' spaces that follow a digit, as in "2 3/4".
-            cleansed1 = cleansed.Substring(0, theSpace + 1) &
+            cleansed = cleansed.Substring(0, theSpace + 1) &
                      Trim(cleansed.Substring(theSpace + 1, (cleansed.Length - 1 - theSpace)))
-            cleansed = cleansed1
 
             theSpace = -1
             For i = 1 To cleansed.Length - 1 - 1
@@ -401,39 +398,38 @@ Module FractionCalculator
 
         '--Extract minus signs to have them all front and together...
 
-        Dim firstMinus(100) As Short
+        Dim numberRunLength(100) As Short
         Dim nn As Short = 1
-        ' firstMinus(i) is the 1-based position of i within a run of digits, spaces, slashes and
-        ' points, and 0 for signs, equals and letters. For "-3x+18=6y" it is 0,1,0,0,1,2,0,1,0.
+        ' numberRunLength(i) is the 1-based position of i within a run of digits, spaces, slashes
+        ' and points, and 0 for signs, equals and letters. For "-3x+18=6y" it is 0,1,0,0,1,2,0,1,0.
         For i = 0 To cleansed2.Length - 1
             If IsDigit(charArray(i)) Or charArray(i) = " " Or charArray(i) = "/" Or charArray(i) = "." Then
-                firstMinus(i) = nn
+                numberRunLength(i) = nn
                 nn += 1
             Else
-                firstMinus(i) = 0
+                numberRunLength(i) = 0
                 nn = 1
             End If
         Next
 
         ' -generate final array of strings
-        Dim theEquation As String = ""
         ' Holds at most 20 tokens, starting at index 1.
         Dim simpleEqn(20) As String
         Dim indSimp As Short = 1
         Dim nAfter As Short
 
         ' Each sign, equals or letter becomes its own token; a number run is emitted, using its
-        ' length from firstMinus(i - 1), when the character after it is reached.
+        ' length from numberRunLength(i - 1), when the character after it is reached.
         For i = 0 To cleansed2.Length - 1 - 1
-            If firstMinus(i) = 0 Then
+            If numberRunLength(i) = 0 Then
                 If i = 0 Then
                     simpleEqn(indSimp) = cleansed2.Substring(i, 1)
                     indSimp += 1
-                ElseIf firstMinus(i - 1) = 0 Then
+                ElseIf numberRunLength(i - 1) = 0 Then
                     simpleEqn(indSimp) = cleansed2.Substring(i, 1)
                     indSimp += 1
                 Else
-                    nAfter = firstMinus(i - 1)
+                    nAfter = numberRunLength(i - 1)
                     simpleEqn(indSimp) = cleansed2.Substring(i - nAfter, nAfter)
                     indSimp += 1
                     simpleEqn(indSimp) = cleansed2.Substring(i, 1)
@@ -444,17 +440,17 @@ Module FractionCalculator
         ' After the loop i is the last index of cleansed2, handled here so a trailing number is
         ' not lost. indSimp ends as the index of the last token, not one past it: "-3x+18=6y"
         ' gives -, 3, x, +, 18, =, 6, y with indSimp 8.
-        If firstMinus(i) = 0 Then
-            If firstMinus(i - 1) = 0 Then
+        If numberRunLength(i) = 0 Then
+            If numberRunLength(i - 1) = 0 Then
                 simpleEqn(indSimp) = cleansed2.Substring(i, 1)
             Else
-                nAfter = firstMinus(i - 1)
+                nAfter = numberRunLength(i - 1)
                 simpleEqn(indSimp) = cleansed2.Substring(i - nAfter, nAfter)
                 indSimp += 1
                 simpleEqn(indSimp) = cleansed2.Substring(i, 1)
             End If
         Else
-            nAfter = firstMinus(i)
+            nAfter = numberRunLength(i)
             simpleEqn(indSimp) = cleansed2.Substring(i - nAfter + 1, nAfter)
         End If
 
@@ -475,8 +471,6 @@ Module FractionCalculator
         ' A scratch text box lets Read parse each number token, so fractions and mixed numbers
         ' work as coefficients.
         myCoef = New TextBox
-
-        nSpaceLen = cleansed2.Length - 1
 
         For i = 1 To indSimp
             If IsDigit(simpleEqn(i).Substring(0, 1)) Or simpleEqn(i).Substring(0, 1) = "." Then
@@ -812,7 +806,6 @@ Module FractionCalculator
         Dim denominator As Long
         Dim numberNonzeroElements As Short = 0
         Dim nMatchZero As Short = 0
-        Dim nValues As Short = integerArray.Length - 1
 
         denominator = 0
 
@@ -945,9 +938,6 @@ Module FractionCalculator
         Dim nDenominator As Long
         Dim numberNonzeroElements As Short = 0
         Dim nMatchZero As Short = 0
-        Dim nValues As Short = integerArray.Length - 1
-
-        Dim lowestValue(nValues) As Long
 
         ' Find lowest value
         For i = 0 To integerArray.Length - 1
