@@ -1,6 +1,3 @@
-Imports System.Media
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -30,7 +27,7 @@ Partial Public Class Form1
 
     Private Sub ResetFonts()
         For Each ctl As Control In Me.pnlProblems.Controls
-            ' And binds tighter than Or, so every Label gets the 14-point font, while the Tag
+            ' And binds tighter than Or, so every Label gets Output_Font14, while the Tag
             ' range 10 to 49 only limits which TextBoxes do.
             If TypeOf ctl Is Label Or TypeOf ctl Is TextBox And ctl.Tag >= 10 And ctl.Tag <= 49 Then
                 ctl.Font = Output_Font14
